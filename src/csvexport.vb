@@ -1,0 +1,91 @@
+Public Class csvexport
+    Dim table As DataTable
+    Dim columns As String()
+    Dim separator As String = ","
+    Dim enclose As Boolean = False
+    Dim quote As String = """"
+    Dim filename As String
+    Public Sub New(_table As DataTable, _Columns As List(Of String))
+
+        table = _table
+        columns = _Columns.ToArray()
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+    Private Sub txtFileName_TextChanged(sender As Object, e As EventArgs) Handles txtFileName.TextChanged
+        btnExport.Enabled = txtFileName.TextLength > 0
+    End Sub
+
+    Private Sub ExportToCSV()
+        Dim toLog As List(Of String) = New List(Of String)
+        ' The header line is built from the column names given to the constructor.
+        Dim record As String = String.Join(separator, columns)
+        If enclose Then
+            ' Quoting turns every separator into quote-separator-quote and wraps the record, so
+            ' with "," the values a and b become "a","b".
+            record = quote & record.Replace(separator, quote & separator & quote) & quote
+        End If
+        toLog.Add(record)
+        ' Maximum equals the row count, so one step per row ends exactly at Maximum; an empty
+        ' table leaves it at 0.
+        ProgressBar1.Maximum = table.Rows.Count
+        ProgressBar1.Value = 0
+        For Each row As DataRow In table.Rows
+            record = String.Join(separator, row.ItemArray)
+            If enclose Then
+                record = quote & record.Replace(separator, quote & separator & quote) & quote
+            End If
+            toLog.Add(record)
+            ProgressBar1.Value += 1
+        Next
+        ' All lines are held in memory and written in one call, replacing any existing file.
+        IO.File.WriteAllLines(filename, toLog.ToArray())
+        MessageBox.Show(Me, "CSV Export complete")
+    End Sub
+
+    Private Sub btnFile_Click(sender As Object, e As EventArgs) Handles btnFile.Click
+        Dim fileDialog As New SaveFileDialog
+        fileDialog.DefaultExt = "csv"
+        If fileDialog.ShowDialog(Me) = DialogResult.OK Then
+            filename = fileDialog.FileName
+            txtFileName.Text = filename
+        End If
+    End Sub
+
+    Private Sub btnExport_Click(sender As Object, e As EventArgs) Handles btnExport.Click
+        ExportToCSV()
+    End Sub
+
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+        enclose = CheckBox1.Checked
+    End Sub
+
+    Private Sub rbTab_Click(sender As Object, e As EventArgs) Handles rbTab.Click, rbPipe.Click, rbComma.Click, rbColon.Click, rbSeniColon.Click
+        ' Each radio button's Tag holds its separator, and the initial "," matches rbComma being
+        ' checked at start.
+        separator = CStr(CType(sender, RadioButton).Tag)
+    End Sub
+
+    Private Sub csvexport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Top = GetSetting(Application.ProductName, Me.Name, "top", Me.Top)
+        Me.Left = GetSetting(Application.ProductName, Me.Name, "left", Me.Left)
+        Me.Width = GetSetting(Application.ProductName, Me.Name, "width", Me.Width)
+        Me.Height = GetSetting(Application.ProductName, Me.Name, "height", Me.Height)
+        ' BackColor is read from the shared "Config" section and is never saved by this form.
+        Me.BackColor = Color.FromArgb(CInt(GetSetting(Application.ProductName, "Config", "BackColor", Me.BackColor.ToArgb)))
+    End Sub
+
+    Private Sub csvexport_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        SaveSetting(Application.ProductName, Me.Name, "top", Me.Top)
+        SaveSetting(Application.ProductName, Me.Name, "left", Me.Left)
+        SaveSetting(Application.ProductName, Me.Name, "height", Me.Height)
+        SaveSetting(Application.ProductName, Me.Name, "width", Me.Width)
+    End Sub
+End Class
