@@ -1,8 +1,8 @@
-''' <summary>
-''' Answers the modal dialogs that the program opens: a timer, ticking in the dialog's own
-''' message loop, finds the first open form that matches and hands it to the answer.
-''' </summary>
-Module Dialogs
+Module TestHelpers
+    ''' <summary>
+    ''' Answers a modal dialog that the program opens: a timer, ticking in the dialog's own
+    ''' message loop, finds the first open form that matches and hands it to the answer.
+    ''' </summary>
     Sub Answer(match As Func(Of Form, Boolean), answer As Action(Of Form))
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
@@ -31,5 +31,9 @@ Module Dialogs
         Dim main As New Form1
         main.Show()
         Return main
+    End Function
+
+    Function Fixture(name As String) As String
+        Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fixtures", name)
     End Function
 End Module
