@@ -42,7 +42,7 @@ Public Class csvexport
             ProgressBar1.Value += 1
         Next
         ' All lines are held in memory and written in one call, replacing any existing file.
-        IO.File.WriteAllLines(filename, toLog.ToArray())
+        IO.File.WriteAllLines(txtFileName.Text, toLog.ToArray())
         MessageBox.Show(Me, "CSV Export complete")
     End Sub
 

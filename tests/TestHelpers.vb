@@ -17,11 +17,47 @@ Module TestHelpers
     End Sub
 
     ''' <summary>
-    ''' The text of an open MessageBox: Mono's message box form keeps it in a private field.
+    ''' A private field of Mono's dialogs, declared in the object's class or a base class.
     ''' </summary>
-    Function MessageText(box As Form) As String
-        Return box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+    Function Internal(target As Object, name As String) As Object
+        Dim type = target.GetType()
+        Do Until type.GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) IsNot Nothing
+            type = type.BaseType
+        Loop
+        Return type.GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(target)
     End Function
+
+    ''' <summary>
+    ''' Runs the action, answers the MessageBox it shows with OK and returns the message.
+    ''' </summary>
+    Function MessageOf(action As Action) As String
+        Dim message As String = Nothing
+        Answer(Function(f) f.GetType().Name = "MessageBoxForm",
+               Sub(f)
+                   message = Internal(f, "msgbox_text")
+                   f.Close()
+               End Sub)
+        action()
+        Return message
+    End Function
+
+    ''' <summary>
+    ''' Answers the next common dialog (Mono's DialogForm) with the dialog object itself.
+    ''' </summary>
+    Sub AnswerCommonDialog(respond As Action(Of Form, CommonDialog))
+        Answer(Function(f) f.GetType().Name = "DialogForm", Sub(f) respond(f, Internal(f, "owner")))
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next file dialog with the given path.
+    ''' </summary>
+    Sub AnswerFileDialog(path As String)
+        AnswerCommonDialog(
+            Sub(f, dialog)
+                DirectCast(Internal(dialog, "fileNameComboBox"), ComboBox).Text = path
+                DirectCast(Internal(dialog, "openSaveButton"), Button).PerformClick()
+            End Sub)
+    End Sub
 
     ''' <summary>
     ''' Runs the program's main form from its output folder, where the ADIF lists lie.

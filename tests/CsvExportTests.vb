@@ -1,0 +1,43 @@
+Public Class CsvExportTests
+    Private Shared Function OpenCsvExport(main As Form1) As csvexport
+        main.Filename = Fixture("logbook.mdb")
+        main.btnExportCSV.PerformClick()
+        Return main.OwnedForms.OfType(Of csvexport).Single()
+    End Function
+
+    Private Shared Function NewPath() As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".csv")
+    End Function
+
+    <Fact>
+    Public Sub ExportWritesTheHeaderAndEveryRowQuotedWithTheChosenSeparator()
+        Dim path = NewPath()
+        Using main = StartMainForm()
+            Dim csv = OpenCsvExport(main)
+            AnswerFileDialog(path)
+            csv.btnFile.PerformClick()
+            csv.rbSeniColon.PerformClick()
+            csv.CheckBox1.Checked = True
+            Assert.Equal("CSV Export complete", MessageOf(AddressOf csv.btnExport.PerformClick))
+        End Using
+        Assert.Equal({
+            """Call"";""QSODate"";""TimeOn"";""TimeOff"";""Band"";""Freq"";""Mode"";""RSTSent"";""County"";""State"";""Power"";""Confirmed"";""Comment""",
+            """W1AW"";""2019-05-04 00:00:00"";""2019-05-04 18:30:00"";""1899-12-30 18:42:00"";""20m"";""14.074"";""FT8"";""-10"";""Hartford"";""CT"";""100"";""1"";""first contact""",
+            """K2ABC"";""2019-05-05 00:00:00"";""2019-05-05 07:05:00"";""1899-12-30 07:15:00"";""40m"";""7.1"";""SSB"";""59"";""Kings"";""NY"";""5"";""0"";""said ""73"", see you""",
+            """VE3XYZ"";""2019-06-01 00:00:00"";""2019-06-01 23:59:00"";"""";""15m"";""21.2"";""CW"";""599"";"""";"""";"""";""0"";"""""
+        }, IO.File.ReadAllLines(path))
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesToATypedPath()
+        Dim path = NewPath()
+        Using main = StartMainForm()
+            Dim csv = OpenCsvExport(main)
+            csv.txtFileName.Text = path
+            Assert.Equal("CSV Export complete", MessageOf(AddressOf csv.btnExport.PerformClick))
+        End Using
+        Dim lines = IO.File.ReadAllLines(path)
+        Assert.Equal("Call,QSODate,TimeOn,TimeOff,Band,Freq,Mode,RSTSent,County,State,Power,Confirmed,Comment", lines(0))
+        Assert.Equal(4, lines.Length)
+    End Sub
+End Class
