@@ -187,6 +187,8 @@ Public Class adifexport
     End Sub
     Private Sub adifexport_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim appname As String = Application.ProductName
+        ' Manual, so that the saved position below is kept rather than centred over the main form.
+        Me.StartPosition = FormStartPosition.Manual
         ' The current bounds are the defaults, so the first run keeps the designer layout.
         Me.Top = GetSetting(appname, Me.Name, "top", Me.Top)
         Me.Left = GetSetting(appname, Me.Name, "left", Me.Left)

@@ -74,6 +74,8 @@ Public Class csvexport
     End Sub
 
     Private Sub csvexport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Manual, so that the saved position below is kept rather than centred over the main form.
+        Me.StartPosition = FormStartPosition.Manual
         Me.Top = GetSetting(Application.ProductName, Me.Name, "top", Me.Top)
         Me.Left = GetSetting(Application.ProductName, Me.Name, "left", Me.Left)
         Me.Width = GetSetting(Application.ProductName, Me.Name, "width", Me.Width)

@@ -40,4 +40,20 @@ Public Class CsvExportTests
         Assert.Equal("Call,QSODate,TimeOn,TimeOff,Band,Freq,Mode,RSTSent,County,State,Power,Confirmed,Comment", lines(0))
         Assert.Equal(4, lines.Length)
     End Sub
+
+    <Fact>
+    Public Sub ExportFormsRestoreThePositionAndSizeSavedOnClosing()
+        Using main = StartMainForm()
+            main.Filename = Fixture("logbook.mdb")
+            For Each open In New Action() {AddressOf main.btnExportCSV.PerformClick, AddressOf main.btnExportADIF.PerformClick}
+                open()
+                Dim export = main.OwnedForms.Last(Function(f) Not f.IsDisposed)
+                Dim bounds = If(export.Left = 40, New Rectangle(60, 50, export.Width - 10, export.Height - 10), New Rectangle(40, 30, export.Width + 10, export.Height + 10))
+                export.Bounds = bounds
+                export.Close()
+                open()
+                Assert.Equal(bounds, main.OwnedForms.Last(Function(f) Not f.IsDisposed).Bounds)
+            Next
+        End Using
+    End Sub
 End Class
