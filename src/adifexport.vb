@@ -38,7 +38,7 @@ Public Class adifexport
             tabcomp.Controls.Add(item, curcol, currow)
         Next
         Dim adheader As String = "This file was created by MDB2ADIF Utility on " & Date.Now.ToLongDateString & vbCrLf
-        adheader &= "<adif_ver:4>2.7.2" & vbCrLf
+        adheader &= "<adif_ver:5>2.7.2" & vbCrLf
         adheader &= "<EOH>"
         Me.adifOutput.AppendLine(adheader)
     End Sub

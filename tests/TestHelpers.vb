@@ -3,13 +3,14 @@ Module TestHelpers
     ''' Answers a modal dialog that the program opens: a timer, ticking in the dialog's own
     ''' message loop, finds the first open form that matches and hands it to the answer.
     ''' </summary>
-    Sub Answer(match As Func(Of Form, Boolean), answer As Action(Of Form))
+    Sub Answer(match As Func(Of Form, Boolean), answer As Action(Of Form), Optional times As Integer = 1)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
                 Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso match(f))
                 If dialog IsNot Nothing Then
-                    timer.Dispose()
+                    times -= 1
+                    If times = 0 Then timer.Dispose()
                     answer(dialog)
                 End If
             End Sub
