@@ -10,7 +10,8 @@ Public Class AdifExportTests
     ''' </summary>
     Private Shared Sub Map(adif As adifexport, ParamArray columnsAndFields As String())
         For i = 0 To columnsAndFields.Length - 1 Step 2
-            Dim selector = adif.fields.Single(Function(s) s.LogField = columnsAndFields(i))
+            Dim column = columnsAndFields(i)
+            Dim selector = adif.fields.Single(Function(s) s.LogField = column)
             selector.cbField.Checked = True
             If columnsAndFields(i + 1) IsNot Nothing Then selector.cboADIF.SelectedItem = columnsAndFields(i + 1)
         Next
