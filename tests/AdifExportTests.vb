@@ -61,16 +61,14 @@ Public Class AdifExportTests
         Using main = StartMainForm()
             Dim adif = OpenAdifExport(main)
             Map(adif, "Call", Nothing)
-            Dim errors As New List(Of String)
-            Answer(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso Internal(f, "msgbox_text").StartsWith("An error"),
-                   Sub(f)
-                       errors.Add(Internal(f, "msgbox_text"))
-                       f.Close()
-                   End Sub, 3)
-            Export(adif)
-            Assert.Equal(3, errors.Count)
-            Assert.StartsWith("An error has occured: ", errors(0))
-            Assert.EndsWith(vbCrLf & "Column Name: Call" & vbCrLf & "ADIF Tag: " & vbCrLf & "Data: W1AW", errors(0))
+            Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".adi")
+            AnswerFileDialog(path)
+            ' One error a row, then the file is saved.
+            Dim messages = MessagesOf(AddressOf adif.btnExport.PerformClick, 4)
+            Assert.StartsWith("An error has occured: ", messages(0))
+            Assert.EndsWith(vbCrLf & "Column Name: Call" & vbCrLf & "ADIF Tag: " & vbCrLf & "Data: W1AW", messages(0))
+            Assert.EndsWith("Data: VE3XYZ", messages(2))
+            Assert.Equal("File saved to " & path, messages(3))
         End Using
     End Sub
 

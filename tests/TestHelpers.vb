@@ -29,17 +29,21 @@ Module TestHelpers
     End Function
 
     ''' <summary>
-    ''' Runs the action, answers the MessageBox it shows with OK and returns the message.
+    ''' Runs the action, answers the MessageBoxes it shows with OK and returns their messages.
     ''' </summary>
-    Function MessageOf(action As Action) As String
-        Dim message As String = Nothing
+    Function MessagesOf(action As Action, count As Integer) As List(Of String)
+        Dim messages As New List(Of String)
         Answer(Function(f) f.GetType().Name = "MessageBoxForm",
                Sub(f)
-                   message = Internal(f, "msgbox_text")
+                   messages.Add(Internal(f, "msgbox_text"))
                    f.Close()
-               End Sub)
+               End Sub, count)
         action()
-        Return message
+        Return messages
+    End Function
+
+    Function MessageOf(action As Action) As String
+        Return MessagesOf(action, 1).Single()
     End Function
 
     ''' <summary>
