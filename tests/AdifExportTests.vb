@@ -21,7 +21,7 @@ Public Class AdifExportTests
     ''' Presses Export, saves to a new file and returns what was written.
     ''' </summary>
     Private Shared Function Export(adif As adifexport) As String
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".adi")
+        Dim path = NewPath(".adi")
         AnswerFileDialog(path)
         Assert.Equal("File saved to " & path, MessageOf(AddressOf adif.btnExport.PerformClick))
         Return IO.File.ReadAllText(path)
@@ -61,7 +61,7 @@ Public Class AdifExportTests
         Using main = StartMainForm()
             Dim adif = OpenAdifExport(main)
             Map(adif, "Call", Nothing)
-            Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".adi")
+            Dim path = NewPath(".adi")
             AnswerFileDialog(path)
             ' One error a row, then the file is saved.
             Dim messages = MessagesOf(AddressOf adif.btnExport.PerformClick, 4)

@@ -5,13 +5,9 @@ Public Class CsvExportTests
         Return main.OwnedForms.OfType(Of csvexport).Single()
     End Function
 
-    Private Shared Function NewPath() As String
-        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".csv")
-    End Function
-
     <Fact>
     Public Sub ExportWritesTheHeaderAndEveryRowQuotedWithTheChosenSeparator()
-        Dim path = NewPath()
+        Dim path = NewPath(".csv")
         Using main = StartMainForm()
             Dim csv = OpenCsvExport(main)
             AnswerFileDialog(path)
@@ -30,7 +26,7 @@ Public Class CsvExportTests
 
     <Fact>
     Public Sub ExportWritesToATypedPath()
-        Dim path = NewPath()
+        Dim path = NewPath(".csv")
         Using main = StartMainForm()
             Dim csv = OpenCsvExport(main)
             csv.txtFileName.Text = path

@@ -74,6 +74,13 @@ Module TestHelpers
         Return main
     End Function
 
+    ''' <summary>
+    ''' A new file path in the temporary folder, for an export to write.
+    ''' </summary>
+    Function NewPath(extension As String) As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & extension)
+    End Function
+
     Function Fixture(name As String) As String
         Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fixtures", name)
     End Function
