@@ -63,7 +63,7 @@ Module Module1
         Next
     End Sub
     Sub readarrl()
-        Dim fields = File.ReadAllLines("adif_bands.txt")
+        Dim fields = File.ReadAllLines("adif_arrl.txt")
 
         For Each field In fields
             Dim entry As New arrl_Field

@@ -6,6 +6,7 @@ Public Class StartTests
         Using main = StartMainForm()
             Assert.Contains("CALL", GetADIFFields())
             Assert.Equal("DATE", GetADIFType("QSO_DATE"))
+            Assert.Contains(arrl_fields, Function(a) a.section = "EMA" AndAlso a.name = "Eastern Massachusetts")
             Assert.Equal("Version: 1.0.0", main.StatusVersion.Text)
             Assert.Equal("Copyright © 2026 MDB2ADIF", main.StatusCopyright.Text)
 
