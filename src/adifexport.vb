@@ -64,10 +64,11 @@ Public Class adifexport
         Me.ProgressBar1.Maximum = Me.logbook.Rows.Count
         Me.ProgressBar1.Value = 0
 
-        ' create the output
+        ' create the output, after the header that adifOutput keeps for every export
+        Dim records As New StringBuilder(Me.adifOutput.ToString)
         For Each row As DataRow In Me.logbook.Rows
             ' Create ADIF Output
-            Me.adifOutput.AppendLine(CreateADIFString(row))
+            records.AppendLine(CreateADIFString(row))
             ProgressBar1.Value += 1
         Next
         ' create a file dialog to ask for the file name to  save as
@@ -76,7 +77,7 @@ Public Class adifexport
         dlg.InitialDirectory = userfolder
         If dlg.ShowDialog(Me) = DialogResult.OK Then
             ' save the export file
-            Dim output As String = Me.adifOutput.ToString
+            Dim output As String = records.ToString
             File.WriteAllText(dlg.FileName, output)
             MessageBox.Show(Me, "File saved to " & dlg.FileName)
         End If

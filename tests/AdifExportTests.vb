@@ -48,11 +48,13 @@ Public Class AdifExportTests
         Using main = StartMainForm()
             Dim adif = OpenAdifExport(main)
             Map(adif, "QSODate", "QSO_DATE", "County", "CNTY")
-            Assert.Equal(Header &
+            Dim expected = Header &
                 "<QSO_DATE:8>20190504 <CNTY:13>Hartford, USA <EOR>" & Environment.NewLine &
                 "<QSO_DATE:8>20190505 <CNTY:10>Kings, USA <EOR>" & Environment.NewLine &
-                "<QSO_DATE:8>20190601 <EOR>" & Environment.NewLine,
-                Export(adif))
+                "<QSO_DATE:8>20190601 <EOR>" & Environment.NewLine
+            Assert.Equal(expected, Export(adif))
+            ' A second export writes each record once.
+            Assert.Equal(expected, Export(adif))
         End Using
     End Sub
 
