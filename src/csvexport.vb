@@ -22,22 +22,14 @@ Public Class csvexport
     Private Sub ExportToCSV()
         Dim toLog As List(Of String) = New List(Of String)
         ' The header line is built from the column names given to the constructor.
-        Dim record As String = String.Join(separator, columns)
-        If enclose Then
-            ' Quoting turns every separator into quote-separator-quote and wraps the record, so
-            ' with "," the values a and b become "a","b".
-            record = quote & record.Replace(separator, quote & separator & quote) & quote
-        End If
+        Dim record As String = String.Join(separator, columns.Select(Function(c) CsvValue(c)))
         toLog.Add(record)
         ' Maximum equals the row count, so one step per row ends exactly at Maximum; an empty
         ' table leaves it at 0.
         ProgressBar1.Maximum = table.Rows.Count
         ProgressBar1.Value = 0
         For Each row As DataRow In table.Rows
-            record = String.Join(separator, row.ItemArray)
-            If enclose Then
-                record = quote & record.Replace(separator, quote & separator & quote) & quote
-            End If
+            record = String.Join(separator, row.ItemArray.Select(Function(v) CsvValue(v)))
             toLog.Add(record)
             ProgressBar1.Value += 1
         Next
@@ -45,6 +37,18 @@ Public Class csvexport
         IO.File.WriteAllLines(txtFileName.Text, toLog.ToArray())
         MessageBox.Show(Me, "CSV Export complete")
     End Sub
+
+    ''' <summary>
+    ''' One value as a field: quoted when quotes are ticked, or when it holds the separator, a quote
+    ''' or a line break, with each quote inside doubled; with "," the value a,"b" becomes "a,""b""".
+    ''' </summary>
+    Private Function CsvValue(value As Object) As String
+        Dim field As String = value.ToString
+        If enclose OrElse field.IndexOfAny((separator & quote & vbCrLf).ToCharArray) >= 0 Then
+            field = quote & field.Replace(quote, quote & quote) & quote
+        End If
+        Return field
+    End Function
 
     Private Sub btnFile_Click(sender As Object, e As EventArgs) Handles btnFile.Click
         Dim fileDialog As New SaveFileDialog

@@ -19,7 +19,7 @@ Public Class CsvExportTests
         Assert.Equal({
             """Call"";""QSODate"";""TimeOn"";""TimeOff"";""Band"";""Freq"";""Mode"";""RSTSent"";""County"";""State"";""Power"";""Confirmed"";""Comment""",
             """W1AW"";""2019-05-04 00:00:00"";""2019-05-04 18:30:00"";""1899-12-30 18:42:00"";""20m"";""14.074"";""FT8"";""-10"";""Hartford"";""CT"";""100"";""1"";""first contact""",
-            """K2ABC"";""2019-05-05 00:00:00"";""2019-05-05 07:05:00"";""1899-12-30 07:15:00"";""40m"";""7.1"";""SSB"";""59"";""Kings"";""NY"";""5"";""0"";""said ""73"", see you""",
+            """K2ABC"";""2019-05-05 00:00:00"";""2019-05-05 07:05:00"";""1899-12-30 07:15:00"";""40m"";""7.1"";""SSB"";""59"";""Kings"";""NY"";""5"";""0"";""said """"73"""", see you""",
             """VE3XYZ"";""2019-06-01 00:00:00"";""2019-06-01 23:59:00"";"""";""15m"";""21.2"";""CW"";""599"";"""";"""";"""";""0"";"""""
         }, IO.File.ReadAllLines(path))
     End Sub
@@ -35,6 +35,8 @@ Public Class CsvExportTests
         Dim lines = IO.File.ReadAllLines(path)
         Assert.Equal("Call,QSODate,TimeOn,TimeOff,Band,Freq,Mode,RSTSent,County,State,Power,Confirmed,Comment", lines(0))
         Assert.Equal(4, lines.Length)
+        ' The comma in the comment keeps it one field.
+        Assert.EndsWith(",""said """"73"""", see you""", lines(2))
     End Sub
 
     <Fact>
