@@ -130,6 +130,8 @@ Public Class adifexport
             mess &= vbCrLf & "ADIF Tag: " & adiftag
             mess &= vbCrLf & "Data: " & data
             MessageBox.Show(Me, mess)
+            ' The record is left out rather than written in part, without its <EOR>.
+            adifstring = ""
         End Try
         Return adifstring
     End Function
@@ -162,7 +164,7 @@ Public Class adifexport
 
         For i As Integer = 0 To fields.Count - 1
             If fields(i).cboADIF.SelectedItem = "STATE" Then
-                res = row(fields(i).cbField.Text)
+                res = row(fields(i).cbField.Text).ToString
                 Return res
             End If
         Next

@@ -62,15 +62,32 @@ Public Class AdifExportTests
     Public Sub ATickedColumnWithoutAnAdifFieldShowsTheError()
         Using main = StartMainForm()
             Dim adif = OpenAdifExport(main)
-            Map(adif, "Call", Nothing)
+            Map(adif, "Call", "CALL", "Band", Nothing)
             Dim path = NewPath(".adi")
             AnswerFileDialog(path)
-            ' One error a row, then the file is saved.
+            ' One error a row, then the file is saved, with no record written in part.
             Dim messages = MessagesOf(AddressOf adif.btnExport.PerformClick, 4)
             Assert.StartsWith("An error has occured: ", messages(0))
-            Assert.EndsWith(vbCrLf & "Column Name: Call" & vbCrLf & "ADIF Tag: " & vbCrLf & "Data: W1AW", messages(0))
-            Assert.EndsWith("Data: VE3XYZ", messages(2))
+            Assert.EndsWith(vbCrLf & "Column Name: Band" & vbCrLf & "ADIF Tag: " & vbCrLf & "Data: 20m", messages(0))
+            Assert.EndsWith("Data: 15m", messages(2))
             Assert.Equal("File saved to " & path, messages(3))
+            Assert.DoesNotContain("<CALL", IO.File.ReadAllText(path))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ACountyWithANullStateIsWritten()
+        Using main = StartMainForm()
+            Dim adif = OpenAdifExport(main)
+            ' A NULL cell, as the Jet provider gives it; the stand-in reads NULL as "".
+            Dim row = DirectCast(main.DataGridView1.DataSource, DataTable).Rows(2)
+            row("County") = "Ottawa"
+            row("State") = DBNull.Value
+            Map(adif, "Call", "CALL", "County", "CNTY", "State", "STATE")
+            Dim path = NewPath(".adi")
+            AnswerFileDialog(path)
+            Assert.Equal({"File saved to " & path}, MessagesOf(AddressOf adif.btnExport.PerformClick, 2))
+            Assert.EndsWith("<CALL:6>VE3XYZ <CNTY:8>Ottawa,  <EOR>" & Environment.NewLine, IO.File.ReadAllText(path))
         End Using
     End Sub
 

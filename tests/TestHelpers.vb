@@ -1,9 +1,10 @@
 Module TestHelpers
     ''' <summary>
     ''' Answers a modal dialog that the program opens: a timer, ticking in the dialog's own
-    ''' message loop, finds the first open form that matches and hands it to the answer.
+    ''' message loop, finds the first open form that matches and hands it to respond, until the
+    ''' timer is disposed.
     ''' </summary>
-    Sub Answer(match As Func(Of Form, Boolean), answer As Action(Of Form), Optional times As Integer = 1)
+    Function Answer(match As Func(Of Form, Boolean), respond As Action(Of Form), Optional times As Integer = 1) As Timer
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
@@ -11,11 +12,12 @@ Module TestHelpers
                 If dialog IsNot Nothing Then
                     times -= 1
                     If times = 0 Then timer.Dispose()
-                    answer(dialog)
+                    respond(dialog)
                 End If
             End Sub
         timer.Start()
-    End Sub
+        Return timer
+    End Function
 
     ''' <summary>
     ''' A private field of Mono's dialogs, declared in the object's class or a base class.
@@ -29,16 +31,18 @@ Module TestHelpers
     End Function
 
     ''' <summary>
-    ''' Runs the action, answers the MessageBoxes it shows with OK and returns their messages.
+    ''' Runs the action, answers the MessageBoxes it shows with OK, count at most, and returns their
+    ''' messages.
     ''' </summary>
     Function MessagesOf(action As Action, count As Integer) As List(Of String)
         Dim messages As New List(Of String)
-        Answer(Function(f) f.GetType().Name = "MessageBoxForm",
-               Sub(f)
-                   messages.Add(Internal(f, "msgbox_text"))
-                   f.Close()
-               End Sub, count)
-        action()
+        Using Answer(Function(f) f.GetType().Name = "MessageBoxForm",
+                     Sub(f)
+                         messages.Add(Internal(f, "msgbox_text"))
+                         f.Close()
+                     End Sub, count)
+            action()
+        End Using
         Return messages
     End Function
 
