@@ -188,10 +188,12 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        SaveSetting(Application.ProductName, Me.Name, "top", Me.Top)
-        SaveSetting(Application.ProductName, Me.Name, "left", Me.Left)
-        SaveSetting(Application.ProductName, Me.Name, "height", Me.Height)
-        SaveSetting(Application.ProductName, Me.Name, "width", Me.Width)
+        ' While minimized, the window's own bounds are off-screen; RestoreBounds holds the normal ones.
+        Dim bounds As Rectangle = If(Me.WindowState = FormWindowState.Minimized, Me.RestoreBounds, Me.Bounds)
+        SaveSetting(Application.ProductName, Me.Name, "top", bounds.Top)
+        SaveSetting(Application.ProductName, Me.Name, "left", bounds.Left)
+        SaveSetting(Application.ProductName, Me.Name, "height", bounds.Height)
+        SaveSetting(Application.ProductName, Me.Name, "width", bounds.Width)
     End Sub
 
     Private Sub AutoFitColumnWidthToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoFitColumnWidthToolStripMenuItem.Click

@@ -182,11 +182,13 @@ Public Class adifexport
     End Sub
     ' save form layout
     Private Sub adifexport_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        ' While minimized, the window's own bounds are off-screen; RestoreBounds holds the normal ones.
+        Dim bounds As Rectangle = If(Me.WindowState = FormWindowState.Minimized, Me.RestoreBounds, Me.Bounds)
         Dim appname As String = Application.ProductName
-        SaveSetting(appname, Me.Name, "top", Me.Top)
-        SaveSetting(appname, Me.Name, "left", Me.Left)
-        SaveSetting(appname, Me.Name, "height", Me.Height)
-        SaveSetting(appname, Me.Name, "width", Me.Width)
+        SaveSetting(appname, Me.Name, "top", bounds.Top)
+        SaveSetting(appname, Me.Name, "left", bounds.Left)
+        SaveSetting(appname, Me.Name, "height", bounds.Height)
+        SaveSetting(appname, Me.Name, "width", bounds.Width)
     End Sub
     Private Sub adifexport_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim appname As String = Application.ProductName

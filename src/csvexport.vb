@@ -89,9 +89,11 @@ Public Class csvexport
     End Sub
 
     Private Sub csvexport_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        SaveSetting(Application.ProductName, Me.Name, "top", Me.Top)
-        SaveSetting(Application.ProductName, Me.Name, "left", Me.Left)
-        SaveSetting(Application.ProductName, Me.Name, "height", Me.Height)
-        SaveSetting(Application.ProductName, Me.Name, "width", Me.Width)
+        ' While minimized, the window's own bounds are off-screen; RestoreBounds holds the normal ones.
+        Dim bounds As Rectangle = If(Me.WindowState = FormWindowState.Minimized, Me.RestoreBounds, Me.Bounds)
+        SaveSetting(Application.ProductName, Me.Name, "top", bounds.Top)
+        SaveSetting(Application.ProductName, Me.Name, "left", bounds.Left)
+        SaveSetting(Application.ProductName, Me.Name, "height", bounds.Height)
+        SaveSetting(Application.ProductName, Me.Name, "width", bounds.Width)
     End Sub
 End Class
