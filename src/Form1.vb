@@ -210,7 +210,8 @@ Public Class Form1
         If IsNumeric(Result) AndAlso Integer.TryParse(Result, SetColumnSize) Then
             Dim colCount As Integer = DataGridView1.Columns.Count - 1
             For n As Integer = 0 To colCount
-                DataGridView1.Columns(n).Width = SetColumnSize
+                ' A width below the column's minimum would throw, so 0 or less gives the minimum.
+                DataGridView1.Columns(n).Width = Math.Max(SetColumnSize, DataGridView1.Columns(n).MinimumWidth)
             Next
         Else
             MessageBox.Show("The value '" & Result & "' is not an integer value")
