@@ -17,6 +17,7 @@ Public Class clsMenuRenderer
         MyBase.OnRenderToolStripBackground(e)
         Dim mainBackgroundBrush As New Drawing2D.LinearGradientBrush(e.AffectedBounds, clsColors.clrHorBG_GrayBlue, clsColors.clrHorBG_White, Drawing2D.LinearGradientMode.Horizontal)
         e.Graphics.FillRectangle(mainBackgroundBrush, e.AffectedBounds)
+        mainBackgroundBrush.Dispose()
     End Sub
     Protected Overrides Sub OnRenderImageMargin(ByVal e As System.Windows.Forms.ToolStripRenderEventArgs)
         MyBase.OnRenderImageMargin(e)
@@ -44,6 +45,11 @@ Public Class clsMenuRenderer
         e.Graphics.FillRectangle(lineBrush_Phos, lineBounds_Phos)
 
         e.Graphics.DrawRectangle(submenuBorderPen, submenuBorderBounds)
+        submenuBorderPen.Dispose()
+        submenuBGBrush.Dispose()
+        lineBrush_Phos.Dispose()
+        lineBrush_Per.Dispose()
+        imageMarginBrush.Dispose()
     End Sub
     Protected Overrides Sub OnRenderItemCheck(ByVal e As System.Windows.Forms.ToolStripItemImageRenderEventArgs)
         MyBase.OnRenderItemCheck(e)
@@ -59,6 +65,8 @@ Public Class clsMenuRenderer
             e.Graphics.FillRectangle(imageBGBrush, imageBGBounds)
             e.Graphics.FillRectangle(imageInnerBrush, imageInnerBounds)
             e.Graphics.DrawImage(e.Image, New Point(5, 3))
+            imageInnerBrush.Dispose()
+            imageBGBrush.Dispose()
         Else
             Dim imageBGBounds As New Rectangle(3, 1, 20, 20)
             Dim imageInnerBounds As New Rectangle(4, 2, 18, 18)
@@ -67,6 +75,8 @@ Public Class clsMenuRenderer
             e.Graphics.FillRectangle(imageBGBrush, imageBGBounds)
             e.Graphics.FillRectangle(imageInnerBrush, imageInnerBounds)
             e.Graphics.DrawImage(e.Image, New Point(5, 3))
+            imageInnerBrush.Dispose()
+            imageBGBrush.Dispose()
         End If
     End Sub
     Protected Overrides Sub OnRenderSeparator(ByVal e As System.Windows.Forms.ToolStripSeparatorRenderEventArgs)
@@ -83,6 +93,8 @@ Public Class clsMenuRenderer
 
         e.Graphics.FillRectangle(imageMarginBrush, lineTopBounds)
         e.Graphics.FillRectangle(imageMarginLine, lineBottomBounds)
+        imageMarginLine.Dispose()
+        imageMarginBrush.Dispose()
     End Sub
     ''' <summary>
     ''' ArrowColor must be set before the base call, since the base draws the arrow with it.
@@ -106,6 +118,8 @@ Public Class clsMenuRenderer
                 clsColors.DrawRoundedRectangle(e.Graphics, glassBounds.Left - 1, glassBounds.Top - 1, glassBounds.Width, glassBounds.Height + 1, 4, clsColors.clrToolstripBtn_Border)
                 clsColors.DrawRoundedRectangle(e.Graphics, glassBounds.Left - 2, glassBounds.Top - 2, glassBounds.Width + 2, glassBounds.Height + 3, 4, System.Drawing.Color.White)
                 e.Item.ForeColor = Color.Black
+                borderBrush.Dispose()
+                glassBrush.Dispose()
             ElseIf e.Item.IsOnDropDown = True AndAlso e.Item.Selected = True Then
                 Dim glassBounds As New Rectangle(4, 2, e.Item.Width - 6, e.Item.Height - 4)
                 Dim glassBrush As New Drawing2D.LinearGradientBrush(glassBounds, clsColors.clrSelectedBG_White, clsColors.clrSelectedBG_Blue, Drawing2D.LinearGradientMode.Vertical)
@@ -114,6 +128,8 @@ Public Class clsMenuRenderer
                 e.Graphics.FillRectangle(glassBrush, glassBounds)
                 clsColors.DrawRoundedRectangle(e.Graphics, glassBounds.Left - 1, glassBounds.Top - 1, glassBounds.Width, glassBounds.Height + 1, 6, clsColors.clrSelectedBG_Border)
                 e.Item.ForeColor = Color.Black
+                borderBrush.Dispose()
+                glassBrush.Dispose()
             End If
             ' Runs after the selection branches, so an open top-level item is painted over with
             ' the drop-down colors even while selected.
@@ -126,6 +142,8 @@ Public Class clsMenuRenderer
                 clsColors.DrawRoundedRectangle(e.Graphics, glassBounds.Left - 1, glassBounds.Top - 1, glassBounds.Width, glassBounds.Height + 1, 4, clsColors.clrSelectedBG_Drop_Border)
                 clsColors.DrawRoundedRectangle(e.Graphics, glassBounds.Left - 2, glassBounds.Top - 2, glassBounds.Width + 2, glassBounds.Height + 3, 4, System.Drawing.Color.White)
                 e.Item.ForeColor = Color.Black
+                borderBrush.Dispose()
+                glassBrush.Dispose()
             End If
         End If
     End Sub
