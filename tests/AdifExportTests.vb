@@ -18,12 +18,13 @@ Public Class AdifExportTests
     End Sub
 
     ''' <summary>
-    ''' Presses Export, saves to a new file and returns what was written.
+    ''' Presses Export, saves to a new file and returns what was written. An error box before the
+    ''' "File saved" message fails the test rather than leaving that message unanswered.
     ''' </summary>
     Private Shared Function Export(adif As adifexport) As String
         Dim path = NewPath(".adi")
         AnswerFileDialog(path)
-        Assert.Equal("File saved to " & path, MessageOf(AddressOf adif.btnExport.PerformClick))
+        Assert.Equal({"File saved to " & path}, MessagesOf(AddressOf adif.btnExport.PerformClick, 2))
         Return IO.File.ReadAllText(path)
     End Function
 
@@ -84,10 +85,7 @@ Public Class AdifExportTests
             row("County") = "Ottawa"
             row("State") = DBNull.Value
             Map(adif, "Call", "CALL", "County", "CNTY", "State", "STATE")
-            Dim path = NewPath(".adi")
-            AnswerFileDialog(path)
-            Assert.Equal({"File saved to " & path}, MessagesOf(AddressOf adif.btnExport.PerformClick, 2))
-            Assert.EndsWith("<CALL:6>VE3XYZ <CNTY:8>Ottawa,  <EOR>" & Environment.NewLine, IO.File.ReadAllText(path))
+            Assert.EndsWith("<CALL:6>VE3XYZ <CNTY:8>Ottawa,  <EOR>" & Environment.NewLine, Export(adif))
         End Using
     End Sub
 
