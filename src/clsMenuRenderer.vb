@@ -22,12 +22,12 @@ Public Class clsMenuRenderer
     Protected Overrides Sub OnRenderImageMargin(ByVal e As System.Windows.Forms.ToolStripRenderEventArgs)
         MyBase.OnRenderImageMargin(e)
         Dim imageMarginBrush As New Drawing2D.LinearGradientBrush(e.AffectedBounds, clsColors.clrImageMarginWhite, clsColors.clrImageMarginBlue, Drawing2D.LinearGradientMode.Horizontal)
-        Dim lineBrush_Per As New SolidBrush(clsColors.clrImageMarginLine)
-        Dim lineBrush_Phos As New SolidBrush(System.Drawing.Color.White)
+        Dim lineBrush_Dark As New SolidBrush(clsColors.clrImageMarginLine)
+        Dim lineBrush_White As New SolidBrush(System.Drawing.Color.White)
 
         ' Two 1-pixel columns just right of the margin, dark then white, starting 2 pixels down.
-        Dim lineBounds_Per As New Rectangle(e.AffectedBounds.Width, 2, 1, e.AffectedBounds.Height)
-        Dim lineBounds_Phos As New Rectangle(e.AffectedBounds.Width + 1, 2, 1, e.AffectedBounds.Height)
+        Dim lineBounds_Dark As New Rectangle(e.AffectedBounds.Width, 2, 1, e.AffectedBounds.Height)
+        Dim lineBounds_White As New Rectangle(e.AffectedBounds.Width + 1, 2, 1, e.AffectedBounds.Height)
 
         Dim submenuBGBrush As New SolidBrush(clsColors.clrSubmenuBG)
         Dim submenuBGBounds As New Rectangle(0, 0, e.ToolStrip.Width, e.ToolStrip.Height)
@@ -41,14 +41,14 @@ Public Class clsMenuRenderer
         e.Graphics.FillRectangle(submenuBGBrush, submenuBGBounds) 'Submenu background
         e.Graphics.FillRectangle(imageMarginBrush, e.AffectedBounds)
 
-        e.Graphics.FillRectangle(lineBrush_Per, lineBounds_Per)
-        e.Graphics.FillRectangle(lineBrush_Phos, lineBounds_Phos)
+        e.Graphics.FillRectangle(lineBrush_Dark, lineBounds_Dark)
+        e.Graphics.FillRectangle(lineBrush_White, lineBounds_White)
 
         e.Graphics.DrawRectangle(submenuBorderPen, submenuBorderBounds)
         submenuBorderPen.Dispose()
         submenuBGBrush.Dispose()
-        lineBrush_Phos.Dispose()
-        lineBrush_Per.Dispose()
+        lineBrush_White.Dispose()
+        lineBrush_Dark.Dispose()
         imageMarginBrush.Dispose()
     End Sub
     Protected Overrides Sub OnRenderItemCheck(ByVal e As System.Windows.Forms.ToolStripItemImageRenderEventArgs)
@@ -82,8 +82,8 @@ Public Class clsMenuRenderer
     Protected Overrides Sub OnRenderSeparator(ByVal e As System.Windows.Forms.ToolStripSeparatorRenderEventArgs)
         MyBase.OnRenderSeparator(e)
 
-        Dim imageMarginBrush As New SolidBrush(clsColors.clrImageMarginLine)
-        Dim imageMarginLine As New SolidBrush(System.Drawing.Color.White)
+        Dim lineTopBrush As New SolidBrush(clsColors.clrImageMarginLine)
+        Dim lineBottomBrush As New SolidBrush(System.Drawing.Color.White)
 
         ' Starts at 32 to clear the image margin and runs to the item's right edge; dark row at y
         ' 3, white row at y 4.
@@ -91,10 +91,10 @@ Public Class clsMenuRenderer
         Dim lineBottomBounds As New Rectangle(32, 4, e.Item.Width - 32, 1)
 
 
-        e.Graphics.FillRectangle(imageMarginBrush, lineTopBounds)
-        e.Graphics.FillRectangle(imageMarginLine, lineBottomBounds)
-        imageMarginLine.Dispose()
-        imageMarginBrush.Dispose()
+        e.Graphics.FillRectangle(lineTopBrush, lineTopBounds)
+        e.Graphics.FillRectangle(lineBottomBrush, lineBottomBounds)
+        lineBottomBrush.Dispose()
+        lineTopBrush.Dispose()
     End Sub
     ''' <summary>
     ''' ArrowColor must be set before the base call, since the base draws the arrow with it.
@@ -112,23 +112,19 @@ Public Class clsMenuRenderer
                 ' (3,2,54,18). The border is drawn 1 pixel outside it, the white outline 2.
                 Dim glassBounds As New Rectangle(3, 2, e.Item.Width - 6, e.Item.Height - 4)
                 Dim glassBrush As New Drawing2D.LinearGradientBrush(glassBounds, clsColors.clrSelectedBG_White, clsColors.clrSelectedBG_Header_Blue, Drawing2D.LinearGradientMode.Vertical)
-                Dim borderBrush As New SolidBrush(clsColors.clrToolstripBtn_Border)
 
                 e.Graphics.FillRectangle(glassBrush, glassBounds)
                 clsColors.DrawRoundedRectangle(e.Graphics, glassBounds.Left - 1, glassBounds.Top - 1, glassBounds.Width, glassBounds.Height + 1, 4, clsColors.clrToolstripBtn_Border)
                 clsColors.DrawRoundedRectangle(e.Graphics, glassBounds.Left - 2, glassBounds.Top - 2, glassBounds.Width + 2, glassBounds.Height + 3, 4, System.Drawing.Color.White)
                 e.Item.ForeColor = Color.Black
-                borderBrush.Dispose()
                 glassBrush.Dispose()
             ElseIf e.Item.IsOnDropDown = True AndAlso e.Item.Selected = True Then
                 Dim glassBounds As New Rectangle(4, 2, e.Item.Width - 6, e.Item.Height - 4)
                 Dim glassBrush As New Drawing2D.LinearGradientBrush(glassBounds, clsColors.clrSelectedBG_White, clsColors.clrSelectedBG_Blue, Drawing2D.LinearGradientMode.Vertical)
-                Dim borderBrush As New SolidBrush(clsColors.clrSelectedBG_Border)
 
                 e.Graphics.FillRectangle(glassBrush, glassBounds)
                 clsColors.DrawRoundedRectangle(e.Graphics, glassBounds.Left - 1, glassBounds.Top - 1, glassBounds.Width, glassBounds.Height + 1, 6, clsColors.clrSelectedBG_Border)
                 e.Item.ForeColor = Color.Black
-                borderBrush.Dispose()
                 glassBrush.Dispose()
             End If
             ' Runs after the selection branches, so an open top-level item is painted over with
@@ -136,13 +132,11 @@ Public Class clsMenuRenderer
             If CType(e.Item, ToolStripMenuItem).DropDown.Visible = True AndAlso e.Item.IsOnDropDown = False Then
                 Dim glassBounds As New Rectangle(3, 2, e.Item.Width - 6, e.Item.Height - 4)
                 Dim glassBrush As New Drawing2D.LinearGradientBrush(glassBounds, Color.White, clsColors.clrSelectedBG_Drop_Blue, Drawing2D.LinearGradientMode.Vertical)
-                Dim borderBrush As New SolidBrush(clsColors.clrSelectedBG_Drop_Border)
 
                 e.Graphics.FillRectangle(glassBrush, glassBounds)
                 clsColors.DrawRoundedRectangle(e.Graphics, glassBounds.Left - 1, glassBounds.Top - 1, glassBounds.Width, glassBounds.Height + 1, 4, clsColors.clrSelectedBG_Drop_Border)
                 clsColors.DrawRoundedRectangle(e.Graphics, glassBounds.Left - 2, glassBounds.Top - 2, glassBounds.Width + 2, glassBounds.Height + 3, 4, System.Drawing.Color.White)
                 e.Item.ForeColor = Color.Black
-                borderBrush.Dispose()
                 glassBrush.Dispose()
             End If
         End If
