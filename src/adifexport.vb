@@ -13,7 +13,7 @@ Public Class adifexport
         End If
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
-        ' step 1 -need to load the tab_panel
+        ' load the tab_panel
         tabcomp.ColumnCount = tabcols
         Dim currow As Integer = -1
         Dim curcol As Integer = -1
@@ -77,8 +77,7 @@ Public Class adifexport
         dlg.InitialDirectory = userfolder
         If dlg.ShowDialog(Me) = DialogResult.OK Then
             ' save the export file
-            Dim output As String = records.ToString
-            File.WriteAllText(dlg.FileName, output)
+            File.WriteAllText(dlg.FileName, records.ToString)
             MessageBox.Show(Me, "File saved to " & dlg.FileName)
         End If
 
@@ -136,7 +135,6 @@ Public Class adifexport
         Return adifstring
     End Function
     Private Function AdifTimeFormat(data As String, tag As String) As String
-        Dim ar = data.Split({" "c})
         ' A value that won't parse throws, and CreateADIFString reports it. Times come out as
         ' 24-hour HHmm, e.g. "2019-05-04 18:30" gives 20190504 and 1830.
         Dim d As Date = Date.Parse(data, Globalization.CultureInfo.InvariantCulture)
@@ -160,12 +158,9 @@ Public Class adifexport
         Return adifstr
     End Function
     Private Function GetstateField(row As DataRow) As String
-        Dim res As String
-
         For i As Integer = 0 To fields.Count - 1
             If fields(i).cboADIF.SelectedItem = "STATE" Then
-                res = row(fields(i).cbField.Text).ToString
-                Return res
+                Return row(fields(i).cbField.Text).ToString
             End If
         Next
         ' This is used when no selector maps to STATE.
@@ -200,6 +195,6 @@ Public Class adifexport
         Me.Width = GetSetting(appname, Me.Name, "width", Me.Width)
         Me.Height = GetSetting(appname, Me.Name, "height", Me.Height)
         ' The colour is stored as ARGB integer text under "Config".
-        Me.BackColor = Color.FromArgb(CInt(GetSetting(appname, "Config", "BackColor", Me.BackColor.ToArgb.ToString)))
+        Me.BackColor = Color.FromArgb(GetSetting(appname, "Config", "BackColor", Me.BackColor.ToArgb))
     End Sub
 End Class
