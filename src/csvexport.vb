@@ -4,7 +4,6 @@ Public Class csvexport
     Dim separator As String = ","
     Dim enclose As Boolean = False
     Dim quote As String = """"
-    Dim filename As String
     Public Sub New(_table As DataTable, _Columns As List(Of String))
 
         table = _table
@@ -54,8 +53,7 @@ Public Class csvexport
         Dim fileDialog As New SaveFileDialog
         fileDialog.DefaultExt = "csv"
         If fileDialog.ShowDialog(Me) = DialogResult.OK Then
-            filename = fileDialog.FileName
-            txtFileName.Text = filename
+            txtFileName.Text = fileDialog.FileName
         End If
     End Sub
 
@@ -74,7 +72,7 @@ Public Class csvexport
     Private Sub rbTab_Click(sender As Object, e As EventArgs) Handles rbTab.Click, rbPipe.Click, rbComma.Click, rbColon.Click, rbSeniColon.Click
         ' Each radio button's Tag holds its separator, and the initial "," matches rbComma being
         ' checked at start.
-        separator = CStr(CType(sender, RadioButton).Tag)
+        separator = CType(sender, RadioButton).Tag
     End Sub
 
     Private Sub csvexport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -85,7 +83,7 @@ Public Class csvexport
         Me.Width = GetSetting(Application.ProductName, Me.Name, "width", Me.Width)
         Me.Height = GetSetting(Application.ProductName, Me.Name, "height", Me.Height)
         ' BackColor is read from the shared "Config" section and is never saved by this form.
-        Me.BackColor = Color.FromArgb(CInt(GetSetting(Application.ProductName, "Config", "BackColor", Me.BackColor.ToArgb)))
+        Me.BackColor = Color.FromArgb(GetSetting(Application.ProductName, "Config", "BackColor", Me.BackColor.ToArgb))
     End Sub
 
     Private Sub csvexport_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
