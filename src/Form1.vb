@@ -7,7 +7,6 @@ Public Class Form1
     Private da As OleDbDataAdapter
     Private ds As DataSet
     Private tables As DataTableCollection
-    Private source1 As New BindingSource()
     Private mFileName As String
     Private DataBaseName As String
     Private userTables As DataTable
@@ -109,9 +108,9 @@ Public Class Form1
     Private Function GetUserTableName(userTables As DataTable) As String
         ' Defaults to the first table, so a cancelled dialog still opens that one.
         Dim result As String = userTables.Rows(0)(2)
-        Dim dt As New frmTables(userTables)
-        If dt.ShowDialog(Me) = DialogResult.OK Then
-            result = dt.tablename
+        Dim dlg As New frmTables(userTables)
+        If dlg.ShowDialog(Me) = DialogResult.OK Then
+            result = dlg.tablename
         End If
 
         Return result
@@ -132,13 +131,10 @@ Public Class Form1
 
         Dim dt As DataTable = conn.GetSchema("Columns", filterValues)
 
-        Dim colName As String = ""
-
         Dim names As New List(Of String)
 
-        For Each tbl As DataRow In dt.Rows
-            colName = tbl.Item("Column_name")
-            names.Add(colName)
+        For Each row As DataRow In dt.Rows
+            names.Add(row.Item("Column_name"))
         Next
 
         Return names
@@ -170,8 +166,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnExportADIF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExportADIF.Click
-        Dim val() As String = ColumnName.ToArray
-        Dim adif As New adifexport(val, tables(0))
+        Dim adif As New adifexport(ColumnName.ToArray, tables(0))
         adif.Show(Me)
 
     End Sub
